@@ -65,7 +65,7 @@ Public Class frmMain
         If Len(open_file.FileName) = 0 Then Exit Sub
 
         txtIkona.Text = open_file.FileName()
-        status.Items.Item(2).Text = "Ikonica" + open_file.FileName
+        status.Items.Item(2).Text = "Ikonica: " + open_file.FileName
     End Sub
 
     Private Sub SelektujFascikluToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelektujFascikluToolStripMenuItem.Click
@@ -243,6 +243,7 @@ Public Class frmMain
 
 greska:
 
+        FileClose(1)
         MsgBox("Nesto nije uredu, ne mogu uraditi ovu operaciju", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Upozorenje")
         Exit Sub
     End Sub
@@ -368,6 +369,7 @@ greska:
 
 greska:
 
+        FileClose(1)
         MsgBox("Nesto nije uredu, ne mogu uraditi ovu operaciju", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Upozorenje")
         Exit Sub
     End Sub
