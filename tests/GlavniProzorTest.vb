@@ -106,6 +106,10 @@ Public Class GlavniProzorTest
             Assert.False(File.Exists(Path.Combine(koren, "Folder", "Desktop.ini")))
 
             IzaberiFajl(f.open_file, Path.Combine(koren, "ikonica.ico"), Sub() f.cmdIkona.PerformClick())
+            Dim slika = Path.Combine(koren, "slika.jpg")
+            File.Move(slika, slika + ".bak")
+            Assert.Equal("Nesto nije uredu, ne mogu uraditi ovu operaciju", Poruka(Sub() f.clPrimeni.PerformClick()))
+            File.Move(slika + ".bak", slika)
             Assert.Equal("Operacija uspesno izvrsena!", Poruka(Sub() f.clPrimeni.PerformClick()))
             Assert.Contains("IconFile=" + Path.Combine(koren, "ikonica.ico"), File.ReadAllLines(Path.Combine(koren, "Folder", "Desktop.ini")))
         End Using
