@@ -26,7 +26,7 @@ Partial Class frmMain
         Me.AkcijaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SelektujFascikluToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SelektujSlikuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.PrimeniPostavkeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SelektujIkonicuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.clPrimeni = New System.Windows.Forms.ToolStripMenuItem
         Me.PomocToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.InternetPoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -85,7 +85,7 @@ Partial Class frmMain
         '
         'AkcijaToolStripMenuItem
         '
-        Me.AkcijaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SelektujFascikluToolStripMenuItem, Me.SelektujSlikuToolStripMenuItem, Me.PrimeniPostavkeToolStripMenuItem, Me.clPrimeni})
+        Me.AkcijaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SelektujFascikluToolStripMenuItem, Me.SelektujSlikuToolStripMenuItem, Me.SelektujIkonicuToolStripMenuItem, Me.clPrimeni})
         Me.AkcijaToolStripMenuItem.Name = "AkcijaToolStripMenuItem"
         Me.AkcijaToolStripMenuItem.Size = New System.Drawing.Size(47, 20)
         Me.AkcijaToolStripMenuItem.Text = "Akcija"
@@ -102,11 +102,11 @@ Partial Class frmMain
         Me.SelektujSlikuToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
         Me.SelektujSlikuToolStripMenuItem.Text = "Selektuj sliku"
         '
-        'PrimeniPostavkeToolStripMenuItem
+        'SelektujIkonicuToolStripMenuItem
         '
-        Me.PrimeniPostavkeToolStripMenuItem.Name = "PrimeniPostavkeToolStripMenuItem"
-        Me.PrimeniPostavkeToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
-        Me.PrimeniPostavkeToolStripMenuItem.Text = "Selektuj ikonicu"
+        Me.SelektujIkonicuToolStripMenuItem.Name = "SelektujIkonicuToolStripMenuItem"
+        Me.SelektujIkonicuToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
+        Me.SelektujIkonicuToolStripMenuItem.Text = "Selektuj ikonicu"
         '
         'clPrimeni
         '
@@ -390,7 +390,7 @@ Partial Class frmMain
     Friend WithEvents AkcijaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SelektujFascikluToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SelektujSlikuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PrimeniPostavkeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelektujIkonicuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PomocToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InternetPoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KratakSadrzajToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -96,11 +96,7 @@ Public Class frmMain
         status.Items.Item(1).Text = "Image: " + open_file.FileName
     End Sub
 
-    ''' <summary>
-    ''' This item's text is "Selektuj ikonicu". It picks the icon, like cmdIkona, and applies
-    ''' nothing.
-    ''' </summary>
-    Private Sub PrimeniPostavkeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimeniPostavkeToolStripMenuItem.Click
+    Private Sub SelektujIkonicuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelektujIkonicuToolStripMenuItem.Click
         If txtFolder.Text = "" Then
             MsgBox("Morate prvo selektovati folder!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Obavestenje")
             Exit Sub

@@ -26,7 +26,7 @@ Public Class GlavniProzorTest
     Sub SlikaIIkonicaTrazePrvoFolder()
         Using f = Otvori()
             For Each klik As Action In {Sub() f.cmdSlika.PerformClick(), Sub() f.SelektujSlikuToolStripMenuItem.PerformClick(),
-                                        Sub() f.cmdIkona.PerformClick(), Sub() f.PrimeniPostavkeToolStripMenuItem.PerformClick()}
+                                        Sub() f.cmdIkona.PerformClick(), Sub() f.SelektujIkonicuToolStripMenuItem.PerformClick()}
                 Assert.Equal("Morate prvo selektovati folder!", Poruka(klik))
             Next
             Assert.Equal("", f.txtSlika.Text & f.txtIkona.Text)
@@ -51,7 +51,7 @@ Public Class GlavniProzorTest
             Izaberi(f, koren, False, False)
             IzaberiFajl(f.open_file, slika, Sub() f.SelektujSlikuToolStripMenuItem.PerformClick())
             Assert.Equal(slika, f.txtSlika.Text)
-            IzaberiFajl(f.open_file, ikonica, Sub() f.PrimeniPostavkeToolStripMenuItem.PerformClick())
+            IzaberiFajl(f.open_file, ikonica, Sub() f.SelektujIkonicuToolStripMenuItem.PerformClick())
             Assert.Equal(ikonica, f.txtIkona.Text)
         End Using
     End Sub
