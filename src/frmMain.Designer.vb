@@ -41,7 +41,7 @@ Partial Class frmMain
         Me.cmdIkonicaP = New System.Windows.Forms.Button
         Me.cmdSlikaP = New System.Windows.Forms.Button
         Me.cmdKraj = New System.Windows.Forms.Button
-        Me.cmdUkloni = New System.Windows.Forms.Button
+        Me.cmdResetuj = New System.Windows.Forms.Button
         Me.cmdPrimeni = New System.Windows.Forms.Button
         Me.lstLista = New System.Windows.Forms.ListBox
         Me.cmdIkona = New System.Windows.Forms.Button
@@ -149,7 +149,7 @@ Partial Class frmMain
         Me.GroupBox1.Controls.Add(Me.cmdIkonicaP)
         Me.GroupBox1.Controls.Add(Me.cmdSlikaP)
         Me.GroupBox1.Controls.Add(Me.cmdKraj)
-        Me.GroupBox1.Controls.Add(Me.cmdUkloni)
+        Me.GroupBox1.Controls.Add(Me.cmdResetuj)
         Me.GroupBox1.Controls.Add(Me.cmdPrimeni)
         Me.GroupBox1.Controls.Add(Me.lstLista)
         Me.GroupBox1.Controls.Add(Me.cmdIkona)
@@ -244,15 +244,15 @@ Partial Class frmMain
         Me.cmdKraj.Text = "Kraj"
         Me.cmdKraj.UseVisualStyleBackColor = False
         '
-        'cmdUkloni
+        'cmdResetuj
         '
-        Me.cmdUkloni.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.cmdUkloni.Location = New System.Drawing.Point(275, 176)
-        Me.cmdUkloni.Name = "cmdUkloni"
-        Me.cmdUkloni.Size = New System.Drawing.Size(105, 23)
-        Me.cmdUkloni.TabIndex = 11
-        Me.cmdUkloni.Text = "Resetuj"
-        Me.cmdUkloni.UseVisualStyleBackColor = False
+        Me.cmdResetuj.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.cmdResetuj.Location = New System.Drawing.Point(275, 176)
+        Me.cmdResetuj.Name = "cmdResetuj"
+        Me.cmdResetuj.Size = New System.Drawing.Size(105, 23)
+        Me.cmdResetuj.TabIndex = 11
+        Me.cmdResetuj.Text = "Resetuj"
+        Me.cmdResetuj.UseVisualStyleBackColor = False
         '
         'cmdPrimeni
         '
@@ -404,7 +404,7 @@ Partial Class frmMain
     Friend WithEvents cmdFolder As System.Windows.Forms.Button
     Friend WithEvents status As System.Windows.Forms.StatusStrip
     Friend WithEvents cmdKraj As System.Windows.Forms.Button
-    Friend WithEvents cmdUkloni As System.Windows.Forms.Button
+    Friend WithEvents cmdResetuj As System.Windows.Forms.Button
     Friend WithEvents cmdPrimeni As System.Windows.Forms.Button
     Friend WithEvents lstLista As System.Windows.Forms.ListBox
     Friend WithEvents select_folder As System.Windows.Forms.FolderBrowserDialog

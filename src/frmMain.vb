@@ -261,10 +261,9 @@ greska:
     End Sub
 
     ''' <summary>
-    ''' This button is labeled "Resetuj". It only clears the form and leaves files in the folder
-    ''' untouched.
+    ''' Resetuj only clears the form and leaves files in the folder untouched.
     ''' </summary>
-    Private Sub cmdUkloni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUkloni.Click
+    Private Sub cmdResetuj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdResetuj.Click
         txtFolder.Text = ""
         txtSlika.Text = ""
         txtIkona.Text = ""

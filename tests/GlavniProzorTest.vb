@@ -47,7 +47,7 @@ Public Class GlavniProzorTest
             Assert.Equal(ikonica, f.txtIkona.Text)
             Assert.Equal("Ikonica: " + ikonica, f.status.Items(2).Text)
 
-            f.cmdUkloni.PerformClick()
+            f.cmdResetuj.PerformClick()
             Izaberi(f, koren, False, False)
             IzaberiFajl(f.open_file, slika, Sub() f.SelektujSlikuToolStripMenuItem.PerformClick())
             Assert.Equal(slika, f.txtSlika.Text)
@@ -155,7 +155,7 @@ Public Class GlavniProzorTest
         Using f = Otvori()
             Izaberi(f, koren, True, True)
             Poruka(Sub() f.cmdPrimeni.PerformClick())
-            f.cmdUkloni.PerformClick()
+            f.cmdResetuj.PerformClick()
             Assert.Equal("", f.txtFolder.Text & f.txtSlika.Text & f.txtIkona.Text)
             Assert.Equal({"Folder: Nije izabran", "Slika: Nije izabrana", "Ikonica: Nije izabrana"},
                          f.status.Items.Cast(Of ToolStripItem)().Select(Function(s) s.Text))
