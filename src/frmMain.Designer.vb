@@ -29,7 +29,7 @@ Partial Class frmMain
         Me.SelektujIkonicuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.clPrimeni = New System.Windows.Forms.ToolStripMenuItem
         Me.PomocToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.InternetPoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InternetPomocToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.KratakSadrzajToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ONamaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
@@ -116,16 +116,16 @@ Partial Class frmMain
         '
         'PomocToolStripMenuItem
         '
-        Me.PomocToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InternetPoToolStripMenuItem, Me.KratakSadrzajToolStripMenuItem, Me.ONamaToolStripMenuItem})
+        Me.PomocToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InternetPomocToolStripMenuItem, Me.KratakSadrzajToolStripMenuItem, Me.ONamaToolStripMenuItem})
         Me.PomocToolStripMenuItem.Name = "PomocToolStripMenuItem"
         Me.PomocToolStripMenuItem.Size = New System.Drawing.Size(50, 20)
         Me.PomocToolStripMenuItem.Text = "Pomoc"
         '
-        'InternetPoToolStripMenuItem
+        'InternetPomocToolStripMenuItem
         '
-        Me.InternetPoToolStripMenuItem.Name = "InternetPoToolStripMenuItem"
-        Me.InternetPoToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.InternetPoToolStripMenuItem.Text = "Internet pomoc"
+        Me.InternetPomocToolStripMenuItem.Name = "InternetPomocToolStripMenuItem"
+        Me.InternetPomocToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.InternetPomocToolStripMenuItem.Text = "Internet pomoc"
         '
         'KratakSadrzajToolStripMenuItem
         '
@@ -392,7 +392,7 @@ Partial Class frmMain
     Friend WithEvents SelektujSlikuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SelektujIkonicuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PomocToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents InternetPoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InternetPomocToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KratakSadrzajToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ONamaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox

@@ -244,7 +244,7 @@ greska:
         Exit Sub
     End Sub
 
-    Private Sub InternetPoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InternetPoToolStripMenuItem.Click
+    Private Sub InternetPomocToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InternetPomocToolStripMenuItem.Click
         frmInternet.Show()
     End Sub
 

@@ -21,7 +21,7 @@ Public Class PomocTest
 
     <Fact>
     Sub InternetPomocPrikazujeAdresu()
-        Dim internet = Otvoreni(Of frmInternet)(Function(f) f.InternetPoToolStripMenuItem)
+        Dim internet = Otvoreni(Of frmInternet)(Function(f) f.InternetPomocToolStripMenuItem)
         Assert.Equal("https://learn.microsoft.com/en-us/windows/win32/shell/how-to-customize-folders-with-desktop-ini", internet.lnkAdresa.Text)
         internet.Close()
     End Sub
