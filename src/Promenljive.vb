@@ -11,6 +11,6 @@ Module Promenljive
     Public Ikonica As String
 
     Public Dir As String
-    Public Dir2 As String
+    Public DataDir As String
 
 End Module

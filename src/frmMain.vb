@@ -173,12 +173,12 @@ Public Class frmMain
             ' CreateDirectory does not fail when Data already exists, so a repeated apply reuses
             ' it.
             My.Computer.FileSystem.CreateDirectory(Dir + "\Data")
-            Dir2 = (Dir + "\Data")
+            DataDir = (Dir + "\Data")
             lstLista.Items.Add("Pravim data fajl...")
             ' CopyFile is called without overwrite and fails if Data.jpg already exists, so an
             ' earlier copy, hidden by a previous run, is removed first.
-            If My.Computer.FileSystem.FileExists(Dir2 + "\" + "Data.jpg") = True Then My.Computer.FileSystem.DeleteFile(Dir2 + "\" + "Data.jpg")
-            My.Computer.FileSystem.CopyFile(txtSlika.Text, Dir2 + "\" + "Data.jpg")
+            If My.Computer.FileSystem.FileExists(DataDir + "\" + "Data.jpg") = True Then My.Computer.FileSystem.DeleteFile(DataDir + "\" + "Data.jpg")
+            My.Computer.FileSystem.CopyFile(txtSlika.Text, DataDir + "\" + "Data.jpg")
 
             PrintLine(1, "[.ShellClassInfo]")
             PrintLine(1, "ConfirmFileOp=0")
@@ -208,10 +208,10 @@ Public Class frmMain
             ' SetAttributes replaces every attribute with Hidden alone, so any ReadOnly or Archive
             ' flag is cleared. This only runs after FileClose, once the settings file and the
             ' picture copy are complete.
-            File.SetAttributes(Dir2 + "\" + "Data.jpg", FileAttributes.Hidden)
+            File.SetAttributes(DataDir + "\" + "Data.jpg", FileAttributes.Hidden)
             File.SetAttributes(txtFolder.Text, FileAttributes.Hidden)
             Dim val As DirectoryInfo
-            val = My.Computer.FileSystem.GetDirectoryInfo(Dir2)
+            val = My.Computer.FileSystem.GetDirectoryInfo(DataDir)
             ' The Data folder also ends with Hidden as its only attribute.
             val.Attributes = FileAttributes.Hidden
 
@@ -321,10 +321,10 @@ greska:
             lstLista.Items.Add("Upisujem podatke...")
             lstLista.Items.Add("Kreiram folder...")
             My.Computer.FileSystem.CreateDirectory(Dir + "\Data")
-            Dir2 = (Dir + "\Data")
+            DataDir = (Dir + "\Data")
             lstLista.Items.Add("Pravim data fajl...")
-            If My.Computer.FileSystem.FileExists(Dir2 + "\" + "Data.jpg") = True Then My.Computer.FileSystem.DeleteFile(Dir2 + "\" + "Data.jpg")
-            My.Computer.FileSystem.CopyFile(txtSlika.Text, Dir2 + "\" + "Data.jpg")
+            If My.Computer.FileSystem.FileExists(DataDir + "\" + "Data.jpg") = True Then My.Computer.FileSystem.DeleteFile(DataDir + "\" + "Data.jpg")
+            My.Computer.FileSystem.CopyFile(txtSlika.Text, DataDir + "\" + "Data.jpg")
 
             PrintLine(1, "[.ShellClassInfo]")
             PrintLine(1, "ConfirmFileOp=0")
@@ -345,10 +345,10 @@ greska:
 
             FileClose(1)
 
-            File.SetAttributes(Dir2 + "\" + "Data.jpg", FileAttributes.Hidden)
+            File.SetAttributes(DataDir + "\" + "Data.jpg", FileAttributes.Hidden)
             File.SetAttributes(txtFolder.Text, FileAttributes.Hidden)
             Dim val As DirectoryInfo
-            val = My.Computer.FileSystem.GetDirectoryInfo(Dir2)
+            val = My.Computer.FileSystem.GetDirectoryInfo(DataDir)
             val.Attributes = FileAttributes.Hidden
 
             MsgBox("Operacija uspesno izvrsena!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Posao obavljen")
