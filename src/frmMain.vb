@@ -64,7 +64,7 @@ Public Class frmMain
 
         If Len(open_file.FileName) = 0 Then Exit Sub
 
-        txtIkona.Text = open_file.FileName()
+        txtIkona.Text = open_file.FileName
         status.Items.Item(2).Text = "Ikonica: " + open_file.FileName
     End Sub
 
@@ -173,7 +173,7 @@ Public Class frmMain
             ' CreateDirectory does not fail when Data already exists, so a repeated apply reuses
             ' it.
             My.Computer.FileSystem.CreateDirectory(Dir + "\Data")
-            DataDir = (Dir + "\Data")
+            DataDir = Dir + "\Data"
             lstLista.Items.Add("Pravim data fajl...")
             ' CopyFile is called without overwrite and fails if Data.jpg already exists, so an
             ' earlier copy, hidden by a previous run, is removed first.
@@ -210,10 +210,8 @@ Public Class frmMain
             ' picture copy are complete.
             File.SetAttributes(DataDir + "\" + "Data.jpg", FileAttributes.Hidden)
             File.SetAttributes(txtFolder.Text, FileAttributes.Hidden)
-            Dim val As DirectoryInfo
-            val = My.Computer.FileSystem.GetDirectoryInfo(DataDir)
             ' The Data folder also ends with Hidden as its only attribute.
-            val.Attributes = FileAttributes.Hidden
+            My.Computer.FileSystem.GetDirectoryInfo(DataDir).Attributes = FileAttributes.Hidden
 
             MsgBox("Operacija uspesno izvrsena!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Posao obavljen")
         Else
@@ -321,7 +319,7 @@ greska:
             lstLista.Items.Add("Upisujem podatke...")
             lstLista.Items.Add("Kreiram folder...")
             My.Computer.FileSystem.CreateDirectory(Dir + "\Data")
-            DataDir = (Dir + "\Data")
+            DataDir = Dir + "\Data"
             lstLista.Items.Add("Pravim data fajl...")
             If My.Computer.FileSystem.FileExists(DataDir + "\" + "Data.jpg") = True Then My.Computer.FileSystem.DeleteFile(DataDir + "\" + "Data.jpg")
             My.Computer.FileSystem.CopyFile(txtSlika.Text, DataDir + "\" + "Data.jpg")
@@ -347,9 +345,7 @@ greska:
 
             File.SetAttributes(DataDir + "\" + "Data.jpg", FileAttributes.Hidden)
             File.SetAttributes(txtFolder.Text, FileAttributes.Hidden)
-            Dim val As DirectoryInfo
-            val = My.Computer.FileSystem.GetDirectoryInfo(DataDir)
-            val.Attributes = FileAttributes.Hidden
+            My.Computer.FileSystem.GetDirectoryInfo(DataDir).Attributes = FileAttributes.Hidden
 
             MsgBox("Operacija uspesno izvrsena!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Posao obavljen")
         Else
